@@ -18,6 +18,7 @@ Public Class Form1
         Button2.Text = GetSetting("DX4Win_Starter", "Form2_Settings", "TextBox18", "ABC")
         Button3.Text = GetSetting("DX4Win_Starter", "Form2_Settings", "TextBox19", "ABC")
         Button4.Text = GetSetting("DX4Win_Starter", "Form2_Settings", "TextBox20", "ABC")
+        ConfText_laden()
 
         ' The key includes a leading space and must match the key written in the exit handler
         ' character for character, or the saved state is never read back. Str(1) is stored as "
@@ -28,6 +29,7 @@ Public Class Form1
         Else
             EnableVirtualSerialPortToolStripMenuItem.Checked = False
         End If
+        Main()
 
     End Sub
     ''' <summary>
@@ -308,6 +310,7 @@ Public Class Form1
     End Sub
 
     Private Sub BefehleToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BefehleToolStripMenuItem1.Click
+        Form3.Visible = True
 
     End Sub
 
