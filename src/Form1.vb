@@ -134,7 +134,7 @@ Public Class Form1
         Button5.Enabled = True
         Button5.BackColor = Color.Pink
 
-        Button10.Enabled = True
+        Button10.Enabled = False
         Button11.Enabled = False
         Button12.Enabled = False
         Form2.StartenRadio1()
