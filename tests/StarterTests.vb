@@ -176,12 +176,12 @@ Public Class StarterTests
         File.WriteAllText(LiveTxt, "live txt")
         File.WriteAllText(LiveDat, "live dat")
         Forms.Form1.EnableVirtualSerialPortToolStripMenuItem.PerformClick()
-        Process.Start(Path.GetFullPath("VSPEmulator.exe"))
+        Dim vspe = Process.Start(Path.GetFullPath("VSPEmulator.exe"))
         Threading.Thread.Sleep(500)
 
         Forms.Form1.Button10.PerformClick()
 
-        Assert.Equal(0, Running("VSPEmulator"))
+        Assert.True(vspe.WaitForExit(5000))
         Assert.Equal("live dat", File.ReadAllText("c:\dx4w903\K8055_Starter\Radio2\config.dat"))
     End Sub
 
