@@ -23,10 +23,8 @@ Public Class Form3
         Dim ziel As String
         quelle = (TextBox2.Text)
         ziel = (TextBox3.Text)
-        ' Copy without overwrite throws on an existing target, so it is deleted first; Delete
-        ' ignores a missing file.
-        IO.File.Delete((TextBox3.Text))
-        IO.File.Copy(quelle, ziel)
+        ' Overwrites an existing target, and leaves it as it is when the copy fails or both are one file.
+        If IO.Path.GetFullPath(quelle) <> IO.Path.GetFullPath(ziel) Then IO.File.Copy(quelle, ziel, True)
 
     End Sub
 
@@ -38,8 +36,7 @@ Public Class Form3
 
     Private Sub Test111()
 
-        IO.File.Delete("C:\Temp_3\RENVOLIN.DXL")
-        IO.File.Copy("C:\dx4w903\db_log\RENVOLIN.DXL", "C:\Temp_3\RENVOLIN.DXL")
+        IO.File.Copy("C:\dx4w903\db_log\RENVOLIN.DXL", "C:\Temp_3\RENVOLIN.DXL", True)
 
     End Sub
 
@@ -74,16 +71,12 @@ Public Class Form3
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        IO.File.Delete("C:\Temp_3\config.dat")
-        IO.File.Copy("C:\dx4w903\save\config.dat", "C:\Temp_3\config.dat")
+        IO.File.Copy("C:\dx4w903\save\config.dat", "C:\Temp_3\config.dat", True)
 
     End Sub
 
-    ''' <summary>
-    ''' Without a prior delete, this copy throws if the target already exists.
-    ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        IO.File.Copy("c:\Users\Admin\AppData\Local\Apps\2.0\44CCL9MZ.MG7\T7HYXVN8.836\alph..tion_8a2c47995e506fb6_0002.0000_1cc920a628ca5f52\Alpha_87a_Comm.ini", "C:\Temp_3\Alpha_87a_Comm.ini")
+        IO.File.Copy("c:\Users\Admin\AppData\Local\Apps\2.0\44CCL9MZ.MG7\T7HYXVN8.836\alph..tion_8a2c47995e506fb6_0002.0000_1cc920a628ca5f52\Alpha_87a_Comm.ini", "C:\Temp_3\Alpha_87a_Comm.ini", True)
     End Sub
 
 

@@ -130,14 +130,22 @@ Public Class StarterTests
     Public Sub Befehle_OpensTheBenchWhoseCopyOverwritesTheTarget()
         File.WriteAllText("source.txt", "new")
         File.WriteAllText("target.txt", "old")
+        File.WriteAllText("c:\Users\Admin\AppData\Local\Apps\2.0\44CCL9MZ.MG7\T7HYXVN8.836\alph..tion_8a2c47995e506fb6_0002.0000_1cc920a628ca5f52\Alpha_87a_Comm.ini", "ini")
         Forms.Form1.Show()
 
         Forms.Form1.BefehleToolStripMenuItem1.PerformClick()
         Forms.Form3.TextBox2.Text = "source.txt"
         Forms.Form3.TextBox3.Text = "target.txt"
         Forms.Form3.Button1.PerformClick()
+        Forms.Form3.Button6.PerformClick()
+        Forms.Form3.Button6.PerformClick()
 
         Assert.True(Forms.Form3.Visible)
+        Assert.Equal("new", File.ReadAllText("target.txt"))
+        Forms.Form3.TextBox2.Text = "missing.txt"
+        Assert.Throws(Of FileNotFoundException)(Sub() Forms.Form3.Button1.PerformClick())
+        Forms.Form3.TextBox2.Text = "target.txt"
+        Forms.Form3.Button1.PerformClick()
         Assert.Equal("new", File.ReadAllText("target.txt"))
     End Sub
 
