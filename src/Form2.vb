@@ -95,10 +95,9 @@ Public Class Form2
         Kopieren(liveDat.Text, radioDat.Text)
     End Sub
 
-    ' Copy without overwrite throws on an existing target, so it is deleted first.
+    ' Overwrites an existing target, and leaves it as it is when the copy fails or both are one file.
     Private Sub Kopieren(quelle As String, ziel As String)
-        IO.File.Delete(ziel)
-        IO.File.Copy(quelle, ziel)
+        If IO.Path.GetFullPath(quelle) <> IO.Path.GetFullPath(ziel) Then IO.File.Copy(quelle, ziel, True)
     End Sub
 
 End Class

@@ -170,12 +170,17 @@ Public Class StarterTests
     Public Sub Stop1_EndsTheLoggerAndCopiesTheLiveFilesBack()
         StartRadio1()
         File.WriteAllText(LiveTxt, "changed in the logger")
+        Forms.Form2.TextBox4.Text = LiveDat
 
         Forms.Form1.Button5.PerformClick()
 
         Assert.Equal(0, Running("dx4win"))
         Assert.Equal("changed in the logger", File.ReadAllText(Radio1Txt))
+        Assert.Equal("radio 1 dat", File.ReadAllText(LiveDat))
         Assert.True(Forms.Form1.Button1.Enabled)
+        File.Delete(Radio1Txt)
+        Assert.Throws(Of FileNotFoundException)(Sub() Forms.Form1.Button1.PerformClick())
+        Assert.Equal("changed in the logger", File.ReadAllText(LiveTxt))
     End Sub
 
     <Fact>
