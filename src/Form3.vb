@@ -21,8 +21,8 @@ Public Class Form3
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim quelle As String
         Dim ziel As String
-        quelle = (TextBox2.Text)
-        ziel = (TextBox3.Text)
+        quelle = TextBox2.Text
+        ziel = TextBox3.Text
         ' Overwrites an existing target, and leaves it as it is when the copy fails or both are one file.
         If IO.Path.GetFullPath(quelle) <> IO.Path.GetFullPath(ziel) Then IO.File.Copy(quelle, ziel, True)
 
